@@ -44,9 +44,8 @@ Public Class Form1
                 ' Real scores are never negative, so -1 keeps this grid from being chosen again.
                 M1rank(Loc) = -1
                 FlagC = False
-                ' This compares against all ten M3 slots, including those not yet refilled in this
-                ' call, which still hold their earlier contents.
-                For ttt = 0 To 9
+                ' Only the M3 slots already filled in this call are compared.
+                For ttt = 0 To GenerationArrayPointer - 1
                     comp(M3, ttt, M1, Loc, FlagD)
                     If FlagD Then FlagC = True
                 Next ttt
@@ -107,13 +106,12 @@ Public Class Form1
         Return M1
     End Function
     ''' <summary>
-    ''' Sets matched to False if any compared cell differs between grid ttt of M1 and grid Loc of
-    ''' M2.
+    ''' Sets matched to False if any cell differs between grid ttt of M1 and grid Loc of M2.
     ''' </summary>
     Function comp(ByVal M1(,,) As Integer, ByVal ttt As Integer, ByVal M2(,,) As Integer, ByVal Loc As Integer, ByRef matched As Boolean)
         matched = True
         For RR = 0 To 8
-            For II = 1 To 8
+            For II = 0 To 8
                 If M1(ttt, RR, II) <> M2(Loc, RR, II) Then
                     matched = False
                 End If
@@ -536,9 +534,8 @@ Public Class Form1
             nextgen(M2, M2rank, 10000, M1, 50)
             Rank(M1, M1rank, 50)
             FlagG = False
-            ' Only slots 0 to 27 are checked, so the run ends once those 28 grids score the full
-            ' 27, whatever slots 28 to 49 hold.
-            For II = 0 To 27
+            ' The run ends once all 50 grids score the full 27.
+            For II = 0 To 49
                 If M1rank(II) <> 27 Then
                     FlagG = True
                 End If
