@@ -5,14 +5,16 @@ Public Class TrueRandom
         Dim Rnd As New System.Security.Cryptography.RNGCryptoServiceProvider()
 
         Rnd.GetBytes(SomeBytes)
+        Rnd.Dispose()
 
         Dim Total As Long
 
         For i As Integer = 0 To 20
-            Total = Total + SomeBytes(i)
+            Total = (Total * 256 + SomeBytes(i)) Mod MaxNum
         Next
 
-        ' Total is 0 to 5355 (21 bytes, 0-255 each); a MaxNum of zero throws.
+        ' Total is the 21 bytes read as one number, modulo MaxNum, so every value from 0 to
+        ' MaxNum - 1 is about equally likely; a MaxNum of zero throws.
         Return CInt(Total Mod MaxNum)
     End Function
 End Class

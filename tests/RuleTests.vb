@@ -32,6 +32,15 @@ Public Class RuleTests
         Assert.Equal(1000, counts(0) + counts(2) + counts(3))
         Assert.InRange(counts(2), 400, 600)
         Assert.InRange(counts(0), 200, 400)
+        ' With all fifty at 27 the wheel has 1350 places; the middle ten grids hold a fifth of them.
+        Dim middle = 0
+        For grid = 0 To 49
+            ranks(grid) = 27
+        Next
+        For draw = 1 To 2000
+            If Window.selectinst(ranks, picked) \ 10 = 2 Then middle += 1
+        Next
+        Assert.InRange(middle, 300, 500)
     End Sub
 
     <Fact>
