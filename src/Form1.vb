@@ -360,8 +360,7 @@ Public Class Form1
             End If
             M1rank(ZZ) = Rank
         Next ZZ
-        Rank = M1rank
-        Return Rank
+        Return M1rank
     End Function
     Function selectinst(ByVal M1rank() As Integer, ByRef picked As Integer)
         Max = 0
@@ -381,7 +380,7 @@ Public Class Form1
             picked = picked + 1
             CalcNum = CalcNum + M1rank(II)
         End While
-        Return (picked)
+        Return picked
     End Function
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The text converts implicitly to an integer; non-numeric text throws a cast exception,
