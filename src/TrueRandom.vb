@@ -15,6 +15,6 @@ Public Class TrueRandom
 
         ' Total is the 21 bytes read as one number, modulo MaxNum, so every value from 0 to
         ' MaxNum - 1 is about equally likely; a MaxNum of zero throws.
-        Return CInt(Total Mod MaxNum)
+        Return CInt(Total)
     End Function
 End Class
